@@ -32,6 +32,41 @@ Public MustInherit Class FormsFixture
         Return game
     End Function
 
+    ''' <summary>
+    ''' Runs a step and answers, in order, the modal dialogs it opens from a Windows Forms timer:
+    ''' each answer is the button to press, after "text|" when an input box is to be typed into
+    ''' first. A dialog beyond the answers is closed. Returns the titles of the dialogs seen.
+    ''' </summary>
+    Protected Shared Function Answering(ByVal stepToRun As Action, ByVal ParamArray answers() As String) As List(Of String)
+        Dim titles As New List(Of String)
+        Dim seen As New List(Of Form)
+        Dim left As New Queue(Of String)(answers)
+        Using clock As New Timer With {.Interval = 50}
+            AddHandler clock.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                        If Not f.Modal OrElse seen.Contains(f) Then Continue For
+                        seen.Add(f)
+                        titles.Add(f.Text)
+                        If left.Count = 0 Then f.Close() : Continue For
+                        Dim parts = left.Dequeue().Split("|"c)
+                        If parts.Length = 2 Then f.Controls.OfType(Of TextBox).First().Text = parts(0)
+                        f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = parts(parts.Length - 1)).PerformClick()
+                    Next
+                End Sub
+            clock.Start()
+            stepToRun()
+        End Using
+        Return titles
+    End Function
+
+    ''' <summary>
+    ''' Raises a control's event through its protected On... method, as the user's click does.
+    ''' </summary>
+    Protected Shared Sub Raise(ByVal target As Object, ByVal onEvent As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {e})
+    End Sub
+
     Protected Shared Function WordList(ByVal dictNum As Integer) As IEnumerable(Of String)
         Return IO.File.ReadLines(If(dictNum = 1, "/usr/share/dict/american-english-large", "/usr/share/dict/american-english"))
     End Function
