@@ -77,10 +77,13 @@ Public Class GameTests
 
         PickWithSelect(game, WrongLetters(game).First())
         game.Panel1.Visible = True
+        Global.My.Settings.DictNum = 1
+        Global.My.Settings.MinWords = "23"
+        Global.My.Settings.MaxWords = "23"
         game.NewToolStripMenuItem.PerformClick()
 
-        Assert.That(game.pb1.Image, [Is].Not.SameAs(blanks))
-        Assert.That(WordList(2), Does.Contain(game.CurWord))
+        Assert.That(game.CurWord.Length, [Is].EqualTo(23))
+        Assert.That(WordList(1), Does.Contain(game.CurWord))
         Assert.That(game.BadGuesses, [Is].EqualTo(0))
         Assert.That(game.CorrectGuesses, [Is].EqualTo(0))
         Assert.That(game.ListBox1.Items, [Is].EqualTo(Letters.Select(Function(c) c.ToString())))

@@ -66,15 +66,17 @@ Public Class ReflectionLibTests
 
     <Test>
     Public Sub SetTransparentClearsColoursWithinRangeAndKeepsTheOthers()
-        Dim picture As New Bitmap(3, 1)
-        picture.SetPixel(0, 0, Color.FromArgb(200, 100, 50))
-        picture.SetPixel(1, 0, Color.FromArgb(205, 95, 60))
-        picture.SetPixel(2, 0, Color.FromArgb(211, 100, 50))
+        Dim colours = {Color.FromArgb(210, 100, 50), Color.FromArgb(200, 90, 60), Color.FromArgb(200, 100, 61), Color.FromArgb(189, 100, 50)}
+        Dim picture As New Bitmap(4, 1)
+        For x = 0 To 3
+            picture.SetPixel(x, 0, colours(x))
+        Next
 
         Dim cut = Reflection.SetTransparent(picture, Color.FromArgb(200, 100, 50), 10)
 
         Assert.That(cut.GetPixel(0, 0).A, [Is].EqualTo(0))
         Assert.That(cut.GetPixel(1, 0).A, [Is].EqualTo(0))
-        Assert.That(cut.GetPixel(2, 0), [Is].EqualTo(Color.FromArgb(211, 100, 50)))
+        Assert.That(cut.GetPixel(2, 0), [Is].EqualTo(colours(2)))
+        Assert.That(cut.GetPixel(3, 0), [Is].EqualTo(colours(3)))
     End Sub
 End Class
