@@ -3,9 +3,8 @@ Public Class OptionsAndAboutTests
     Inherits FormsFixture
 
     Private Shared Function ShowOptions() As HangManV2.OptionsFRM
-        Dim options = Global.My.Forms.OptionsFRM
-        options.Show()
-        Return options
+        ShowGame().OptionsToolStripMenuItem.PerformClick()
+        Return Global.My.Forms.OptionsFRM
     End Function
 
     <Test>

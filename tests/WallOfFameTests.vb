@@ -31,8 +31,8 @@ Public Class WallOfFameTests
     End Function
 
     Private Shared Function ShowWallOfFame() As HangManV2.RecordsFRM
+        ShowGame().RecordsToolStripMenuItem.PerformClick()
         Dim wall = Global.My.Forms.HangManV2_RecordsFRM
-        wall.Show()
         wall.Animation.Enabled = False
         Return wall
     End Function
@@ -44,6 +44,7 @@ Public Class WallOfFameTests
             Global.My.Settings("Score" & i) = If(i = 3, 100D, 5D)
         Next
         Dim wall = ShowWallOfFame()
+        Assert.That(wall.Visible, [Is].True)
         wall.Index = 3
         wall.Alpha = 300
 
