@@ -67,6 +67,17 @@ Public MustInherit Class FormsFixture
         target.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {e})
     End Sub
 
+    ''' <summary>
+    ''' The Wall of Fame's scores and names, rank 1 first.
+    ''' </summary>
+    Protected Shared Function Scores() As Object()
+        Return Enumerable.Range(1, 5).Select(Function(i) Global.My.Settings("Score" & i)).ToArray()
+    End Function
+
+    Protected Shared Function Names() As Object()
+        Return Enumerable.Range(1, 5).Select(Function(i) Global.My.Settings("Name" & i)).ToArray()
+    End Function
+
     Protected Shared Function WordList(ByVal dictNum As Integer) As IEnumerable(Of String)
         Return IO.File.ReadLines(If(dictNum = 1, "/usr/share/dict/american-english-large", "/usr/share/dict/american-english"))
     End Function

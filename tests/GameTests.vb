@@ -38,14 +38,6 @@ Public Class GameTests
         Return Letters.Where(Function(c) Not game.CurWord.ToUpper().Contains(c)).Select(Function(c) c.ToString())
     End Function
 
-    Private Shared Function Scores() As Object()
-        Return Enumerable.Range(1, 5).Select(Function(i) Global.My.Settings("Score" & i)).ToArray()
-    End Function
-
-    Private Shared Function Names() As Object()
-        Return Enumerable.Range(1, 5).Select(Function(i) Global.My.Settings("Name" & i)).ToArray()
-    End Function
-
     ''' <summary>
     ''' Whether anything is drawn above the blank's line in the slot of a letter (0-based).
     ''' </summary>

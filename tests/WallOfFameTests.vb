@@ -87,8 +87,8 @@ Public Class WallOfFameTests
         Assert.That(wall.Index, [Is].EqualTo(4))
 
         Assert.That(Answering(clear, "Yes"), [Is].EqualTo({"Continue?"}))
-        Assert.That(Enumerable.Range(1, 5).Select(Function(i) Global.My.Settings("Name" & i)), [Is].EqualTo({"Default1", "Default2", "Default3", "Default4", "Default5"}))
-        Assert.That(Enumerable.Range(1, 5).Select(Function(i) Global.My.Settings("Score" & i)), [Is].EqualTo({50D, 40D, 30D, 20D, 10D}))
+        Assert.That(Names(), [Is].EqualTo({"Default1", "Default2", "Default3", "Default4", "Default5"}))
+        Assert.That(Scores(), [Is].EqualTo({50D, 40D, 30D, 20D, 10D}))
         Assert.That(Global.My.Settings.DictNum, [Is].EqualTo(1))
         Assert.That(Global.My.Settings.MinWords, [Is].EqualTo("7"))
         Assert.That(Global.My.Settings.MaxWords, [Is].EqualTo("9"))
