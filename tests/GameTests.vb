@@ -102,6 +102,10 @@ Public Class GameTests
         Assert.That(game.BadGuesses, [Is].EqualTo(1))
         Assert.That(game.ListBox1.Items(25), [Is].EqualTo("__"))
         Assert.That(game.Timer1.Enabled, [Is].True)
+        Assert.That(game.Button1.Enabled, [Is].False)
+        game.ListBox1.SelectedIndex = -1
+        Raise(game.ListBox1, "OnSelectedIndexChanged", EventArgs.Empty)
+        Assert.That(game.Button1.Enabled, [Is].False)
 
         game.ListBox1.SelectedIndex = 25
         Raise(game.ListBox1, "OnDoubleClick", EventArgs.Empty)

@@ -358,8 +358,8 @@ Public Class Form1
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
-        'enables the button (until __ has been selected
-        If ListBox1.SelectedItem = "__" Then
+        'enables the button (until __ or nothing has been selected
+        If ListBox1.SelectedItem = "__" Or ListBox1.SelectedIndex = -1 Then
             Button1.Enabled = False
         Else
             Button1.Enabled = True
