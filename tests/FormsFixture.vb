@@ -79,6 +79,6 @@ Public MustInherit Class FormsFixture
     End Function
 
     Protected Shared Function WordList(ByVal dictNum As Integer) As IEnumerable(Of String)
-        Return IO.File.ReadLines(If(dictNum = 1, "/usr/share/dict/american-english-large", "/usr/share/dict/american-english"))
+        Return IO.File.ReadLines(If(dictNum = 1, "/usr/share/dict/american-english-huge", "/usr/share/dict/american-english"))
     End Function
 End Class

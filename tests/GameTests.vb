@@ -70,11 +70,11 @@ Public Class GameTests
         PickWithSelect(game, WrongLetters(game).First())
         game.Panel1.Visible = True
         Global.My.Settings.DictNum = 1
-        Global.My.Settings.MinWords = "23"
-        Global.My.Settings.MaxWords = "23"
+        Global.My.Settings.MinWords = "24"
+        Global.My.Settings.MaxWords = "24"
         game.NewToolStripMenuItem.PerformClick()
 
-        Assert.That(game.CurWord.Length, [Is].EqualTo(23))
+        Assert.That(game.CurWord.Length, [Is].EqualTo(24))
         Assert.That(WordList(1), Does.Contain(game.CurWord))
         Assert.That(game.BadGuesses, [Is].EqualTo(0))
         Assert.That(game.CorrectGuesses, [Is].EqualTo(0))

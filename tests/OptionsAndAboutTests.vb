@@ -47,9 +47,11 @@ Public Class OptionsAndAboutTests
 
     <Test>
     Public Sub TheMaximumStaysAboveTheMinimumWithinTheListsLongestWord()
+        Global.My.Settings.DictNum = 2
         Global.My.Settings.MinWords = "5"
         Global.My.Settings.MaxWords = "15"
         Dim options = ShowOptions()
+        Assert.That(options.Maxletters.Maximum, [Is].EqualTo(21))
 
         options.minletters.Value = 14
         Assert.That(options.Maxletters.Minimum, [Is].EqualTo(15))

@@ -1,6 +1,6 @@
 ' Stand-in for the word-dictionary component the game was written against, which is outside
 ' code and can't be had here. It keeps only what the game calls: DictNum, FindMatches and Words.
-' The words come from Debian's word lists (packages wamerican-large and wamerican).
+' The words come from Debian's word lists (packages wamerican-huge and wamerican).
 Public Class CDict
 
     ''' <summary>
@@ -19,7 +19,7 @@ Public Class CDict
     ''' </summary>
     Public Sub FindMatches(ByVal pattern As String)
         Dim file As String = "/usr/share/dict/american-english"
-        If DictNum = 1 Then file = "/usr/share/dict/american-english-large"
+        If DictNum = 1 Then file = "/usr/share/dict/american-english-huge"
         Words.Clear()
         For Each word As String In IO.File.ReadLines(file)
             If word.Length = pattern.Length AndAlso Fits(word, pattern) Then

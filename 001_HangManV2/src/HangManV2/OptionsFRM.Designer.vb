@@ -83,6 +83,7 @@ Partial Class OptionsFRM
         'Maxletters
         '
         Me.Maxletters.Location = New System.Drawing.Point(158, 44)
+        Me.Maxletters.Maximum = New Decimal(New Integer() {21, 0, 0, 0})
         Me.Maxletters.Name = "Maxletters"
         Me.Maxletters.Size = New System.Drawing.Size(50, 20)
         Me.Maxletters.TabIndex = 5
