@@ -5,11 +5,18 @@
 Public MustInherit Class FormsFixture
     Private ReadOnly saved As New Hashtable
 
+    ''' <summary>
+    ''' Where the tests save the settings, in place of the user's own user.config.
+    ''' </summary>
+    Protected Shared ReadOnly UserConfigFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "HangMan.Tests.user.config")
+
     <SetUp>
     Public Sub SaveSettings()
         For Each p As Configuration.SettingsProperty In Global.My.Settings.Properties
             saved(p.Name) = Global.My.Settings(p.Name)
         Next
+        ConfigFiles().ExeConfigFilename = GetType(HangManV2.Form1).Assembly.Location & ".config"
+        ConfigFiles().LocalUserConfigFilename = UserConfigFile
     End Sub
 
     <TearDown>
@@ -21,7 +28,20 @@ Public MustInherit Class FormsFixture
         For Each name As String In saved.Keys
             Global.My.Settings(name) = saved(name)
         Next
+        IO.File.Delete(UserConfigFile)
     End Sub
+
+    ''' <summary>
+    ''' The files that Mono's settings provider reads and writes, known once a setting has been read.
+    ''' It takes the defaults from the entry assembly's .config, which a test run lacks, so
+    ''' SaveSettings points it at App.exe.config, as the game's own start reads it.
+    ''' </summary>
+    Private Shared Function ConfigFiles() As Configuration.ExeConfigurationFileMap
+        Dim hidden = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim provider = Global.My.Settings.Providers.Cast(Of Configuration.SettingsProvider)().Single()
+        Dim impl = provider.GetType().GetField("impl", hidden).GetValue(provider)
+        Return impl.GetType().GetField("exeMapCurrent", hidden).GetValue(impl)
+    End Function
 
     ''' <summary>
     ''' Shows the game's main form as My.MyApplication does at start.
