@@ -15,8 +15,9 @@ Public MustInherit Class FormsFixture
         For Each p As Configuration.SettingsProperty In Global.My.Settings.Properties
             saved(p.Name) = Global.My.Settings(p.Name)
         Next
-        ConfigFiles().ExeConfigFilename = GetType(HangManV2.Form1).Assembly.Location & ".config"
-        ConfigFiles().LocalUserConfigFilename = UserConfigFile
+        Dim files = ConfigFiles()
+        files.ExeConfigFilename = GetType(HangManV2.Form1).Assembly.Location & ".config"
+        files.LocalUserConfigFilename = UserConfigFile
     End Sub
 
     <TearDown>
