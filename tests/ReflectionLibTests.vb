@@ -54,6 +54,16 @@ Public Class ReflectionLibTests
         Next
         Assert.That(faded.GetPixel(5, 20).A, [Is].InRange(100, 155))
         Assert.That(faded.GetPixel(20, 20).ToArgb(), [Is].EqualTo(Color.Red.ToArgb()))
+
+        Dim tall As New Bitmap(10, 30)
+        Using g = Graphics.FromImage(tall)
+            g.Clear(Color.Red)
+        End Using
+        Dim narrow = Reflection.CreateFade(tall, 20)
+        Assert.That(narrow.GetPixel(0, 15).A, [Is].EqualTo(0), "a fade longer than half of both sides")
+        Assert.That(narrow.GetPixel(9, 15).A, [Is].EqualTo(0), "a fade longer than half of both sides")
+
+        Assert.That(Reflection.CreateFade(Rows(), 0).GetPixel(0, 5), [Is].EqualTo(Rows().GetPixel(0, 5)), "no fade")
     End Sub
 
     <Test>

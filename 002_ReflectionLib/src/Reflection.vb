@@ -79,9 +79,12 @@ Public Module Reflection
         Dim bmp3 As Bitmap = bmp2
         If length > bmp.Height / 2 Then
             length = bmp.Height / 2
-        ElseIf length > bmp.Width / 2 Then
+        End If
+        If length > bmp.Width / 2 Then
             length = bmp.Width / 2
         End If
+        ' A fade of no length leaves the picture as it is.
+        If length = 0 Then Return bmp
         ' Alpha step per column or row, e.g. length 51 gives 5.
         Dim opaq As Decimal = 255 / length
         Dim defaultopacity As Decimal = 0
