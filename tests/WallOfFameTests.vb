@@ -97,8 +97,8 @@ Public Class WallOfFameTests
 End Class
 
 ''' <summary>
-''' HangManV2.Effects.ApplyBorder as the Wall of Fame calls it: a 20 px border from Snow outside
-''' to Gold inside.
+''' HangManV2.Effects.ApplyBorder as the Wall of Fame calls it, a 20 px border from Snow outside
+''' to Gold inside, and with a brush for the border.
 ''' </summary>
 <TestFixture>
 Public Class ApplyBorderTests
@@ -136,6 +136,17 @@ Public Class ApplyBorderTests
                 AssertNear(framed.GetPixel(corner(0), corner(1)), Color.Gold, style.ToString() & " against the picture at " & corner(0) & "," & corner(1))
                 AssertNear(framed.GetPixel(corner(2), corner(3)), Color.Snow, style.ToString() & " outer corner at " & corner(2) & "," & corner(3))
             Next
+        Next
+    End Sub
+
+    <Test>
+    Public Sub TheGradientBrushFramesThePictureInEveryCornerStyle()
+        Dim red As New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, 100, 80), Color.Red, Color.Red, Drawing2D.LinearGradientMode.Horizontal)
+        For Each style In {HangManV2.Effects.EdgeStyle.Mitter, HangManV2.Effects.EdgeStyle.Square, HangManV2.Effects.EdgeStyle.Round}
+            Dim framed = New HangManV2.Effects().ApplyBorder(Picture, 20, red, style)
+
+            Assert.That(framed.GetPixel(50, 40).ToArgb(), [Is].EqualTo(Color.Blue.ToArgb()), style.ToString() & " picture")
+            Assert.That(framed.GetPixel(50, 10).ToArgb(), [Is].EqualTo(Color.Red.ToArgb()), style.ToString() & " border")
         Next
     End Sub
 End Class

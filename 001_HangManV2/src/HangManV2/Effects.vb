@@ -45,7 +45,9 @@ Class Effects
 
         TempGraphics.FillRectangle(Brush, New Rectangle(0, 0, TempBitmap.Width, TempBitmap.Height))
 
-        If EdgeStyle = EdgeStyle.Square Then
+        If EdgeStyle = EdgeStyle.Square Or EdgeStyle = EdgeStyle.Mitter Then
+
+            TempGraphics.DrawImage(Bitmap, BorderWidth, BorderWidth)
 
         ElseIf EdgeStyle = EdgeStyle.Round Then
 
@@ -53,11 +55,11 @@ Class Effects
             GradientPath.StartFigure()
             GradientPath.AddArc(OutputBitmap.Width - (2 * BorderWidth), 0, BorderWidth * 2, BorderWidth * 2, 0, -90)
             GradientPath.AddLine(OutputBitmap.Width - BorderWidth, 0, BorderWidth, 0)
-            GradientPath.AddArc(0, 0, BorderWidth * 2, BorderWidth * 2, 90, 180)
+            GradientPath.AddArc(0, 0, BorderWidth * 2, BorderWidth * 2, 270, -90)
             GradientPath.AddLine(0, BorderWidth, 0, OutputBitmap.Height - BorderWidth)
             GradientPath.AddArc(0, OutputBitmap.Height - (BorderWidth * 2), BorderWidth * 2, BorderWidth * 2, 180, -90)
             GradientPath.AddLine(BorderWidth, OutputBitmap.Height, OutputBitmap.Width - BorderWidth, OutputBitmap.Height)
-            GradientPath.AddArc(OutputBitmap.Width - (BorderWidth * 2), OutputBitmap.Height - (BorderWidth * 2), BorderWidth * 2, BorderWidth * 2, 0, 360)
+            GradientPath.AddArc(OutputBitmap.Width - (BorderWidth * 2), OutputBitmap.Height - (BorderWidth * 2), BorderWidth * 2, BorderWidth * 2, 90, -90)
             GradientPath.AddLine(OutputBitmap.Width, OutputBitmap.Height - BorderWidth, OutputBitmap.Width, BorderWidth)
             GradientPath.CloseFigure()
 
@@ -92,8 +94,11 @@ Class Effects
             ' exactly equal to this colour becomes transparent.
             TempBitmap.MakeTransparent(Color.FromArgb(152, Color.White))
 
+            GradientPath.Dispose() : GradientBrush.Dispose() : Graphics.Dispose() : IntermidiateBitmap.Dispose()
+
         End If
 
+        TempGraphics.Dispose() : OutputBitmap.Dispose()
         ' OutputBitmap only supplies the size. The result is TempBitmap.
         Return TempBitmap
 
@@ -157,6 +162,7 @@ Class Effects
             ' OuterColor.
             GradientBrush.CenterPoint = New Point(0, BorderWidth)
             BorderGraphics.FillRectangle(GradientBrush, New Rectangle(0, 0, BorderBitmap.Width, BorderBitmap.Height))
+            GradientPath.Dispose() : GradientBrush.Dispose()
 
         ElseIf EdgeStyle = EdgeStyle.Round Then
 
@@ -171,6 +177,7 @@ Class Effects
             GradientBrush.SurroundColors = New Color() {OuterColor}
             GradientBrush.CenterPoint = New Point(0, BorderWidth)
             BorderGraphics.FillRectangle(GradientBrush, New Rectangle(0, 0, BorderBitmap.Width, BorderBitmap.Height))
+            GradientPath.Dispose() : GradientBrush.Dispose()
 
         ElseIf EdgeStyle = EdgeStyle.Square Then
 
@@ -181,6 +188,7 @@ Class Effects
             GradientBrush.SurroundColors = New Color() {OuterColor}
             GradientBrush.CenterPoint = New Point(0, BorderWidth)
             BorderGraphics.FillRectangle(GradientBrush, New Rectangle(0, 0, BorderBitmap.Width, BorderBitmap.Height))
+            GradientPath.Dispose() : GradientBrush.Dispose()
 
         End If
 
@@ -195,6 +203,8 @@ Class Effects
         OutputGraphics.DrawImage(BorderBitmap, New Point(0, OutputBitmap.Height - BorderWidth))
         BorderBitmap.RotateFlip(RotateFlipType.Rotate90FlipNone)
         OutputGraphics.DrawImage(BorderBitmap, New Point(0, 0))
+        OutputGraphics.Dispose() : BorderGraphics.Dispose() : BorderBitmap.Dispose()
+        LinearGradientBrush1.Dispose() : LinearGradientBrush2.Dispose() : LinearGradientBrush3.Dispose() : LinearGradientBrush4.Dispose()
 
         Return OutputBitmap
 
