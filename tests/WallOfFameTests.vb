@@ -53,6 +53,9 @@ Public Class WallOfFameTests
         Dim shown As Bitmap = wall.pb1.BackgroundImage
         Assert.That(TextWidth(shown, True), [Is].EqualTo(WidthOf("3. WWW")).Within(3))
         Assert.That(TextWidth(shown, False), [Is].EqualTo(WidthOf(FormatPercent(1, 3))).Within(3))
+
+        Raise(wall.Animation, "OnTick", EventArgs.Empty)
+        Assert.That(Function() shown.Width, Throws.ArgumentException, "the entry shown before is released")
     End Sub
 
     <Test>

@@ -63,7 +63,10 @@ Public Class ExitButton
         ' Every LightGray pixel becomes transparent, which clears the corners left outside the
         ' outline; LightGray must therefore not be used inside the button itself.
         bmp.MakeTransparent(Color.LightGray)
+        g.Dispose() : pgb.Dispose() : outline.Dispose() : pc.Dispose() : pb.Dispose()
+        Dim Shown As Image = Me.BackgroundImage
         Me.BackgroundImage = bmp
+        If Shown IsNot Nothing Then Shown.Dispose()
     End Sub
 
 
@@ -114,7 +117,10 @@ Public Class ExitButton
         g.DrawLine(pc, 5, 15, 15, 5)
 
         bmp.MakeTransparent(Color.LightGray)
+        g.Dispose() : pgb.Dispose() : outline.Dispose() : pc.Dispose() : pb.Dispose()
+        Dim Shown As Image = Me.BackgroundImage
         Me.BackgroundImage = bmp
+        If Shown IsNot Nothing Then Shown.Dispose()
     End Sub
 
     Sub DrawSelected()
@@ -164,7 +170,10 @@ Public Class ExitButton
         g.DrawLine(pc, 5, 15, 15, 5)
 
         bmp.MakeTransparent(Color.LightGray)
+        g.Dispose() : pgb.Dispose() : outline.Dispose() : pc.Dispose() : pb.Dispose()
+        Dim Shown As Image = Me.BackgroundImage
         Me.BackgroundImage = bmp
+        If Shown IsNot Nothing Then Shown.Dispose()
     End Sub
 
 

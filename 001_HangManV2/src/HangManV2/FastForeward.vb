@@ -58,7 +58,10 @@ Public Class FastForeward
         'triangle for the arrow
         g.FillPolygon(Brushes.Snow, New PointF() {New PointF(5.0F, 5.0F), New PointF(5.0F, 15.0F), New PointF(15.0F, 10.0F)})
 
+        g.Dispose() : pgb.Dispose() : outline.Dispose()
+        Dim Shown As Image = Me.BackgroundImage
         Me.BackgroundImage = bmp
+        If Shown IsNot Nothing Then Shown.Dispose()
     End Sub
 
     Sub DrawHover()
@@ -91,7 +94,10 @@ Public Class FastForeward
         'triangle for the arrow
         g.FillPolygon(Brushes.Snow, New PointF() {New PointF(6.0F, 4.0F), New PointF(6.0F, 14.0F), New PointF(16.0F, 9.0F)})
 
+        g.Dispose() : pgb.Dispose() : outline.Dispose()
+        Dim Shown As Image = Me.BackgroundImage
         Me.BackgroundImage = bmp
+        If Shown IsNot Nothing Then Shown.Dispose()
     End Sub
 
     Sub DrawClicked()
@@ -121,7 +127,10 @@ Public Class FastForeward
         'triangle for the arrow
         g.FillPolygon(Brushes.Snow, New PointF() {New PointF(4.0F, 6.0F), New PointF(4.0F, 16.0F), New PointF(14.0F, 11.0F)})
 
+        g.Dispose() : pgb.Dispose() : outline.Dispose()
+        Dim Shown As Image = Me.BackgroundImage
         Me.BackgroundImage = bmp
+        If Shown IsNot Nothing Then Shown.Dispose()
     End Sub
 
 

@@ -16,11 +16,12 @@ Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         'since this messsage picture box is going to have a gradient or hormony backround, (as are all the other
         'pb's on this form, if the pic box is not initalized (cleanpic) then make a new bitmap
-        Dim pic As New Bitmap(pb2.Width, pb2.Height)
+        Dim pic As Bitmap
         If pb2.Image Is Nothing Then
+            pic = New Bitmap(pb2.Width, pb2.Height)
         Else
-            ' Reuses the existing image so strokes from earlier ticks build up; the bitmap made
-            ' above is only kept when NewWord has cleared pb2.Image.
+            ' Reuses the existing image so strokes from earlier ticks build up; a new bitmap is
+            ' only made when NewWord has cleared pb2.Image.
             pic = pb2.Image
         End If
         'create graphics and a pen with PICBOX alpha propertie
@@ -104,6 +105,7 @@ Public Class Form1
         ' Keeps Alpha in 0 to 254, so Color.FromArgb on the next tick always gets a legal alpha
         ' value.
         If Alpha = 255 Then Alpha = 0
+        g.Dispose() : p.Dispose()
         pb2.Image = pic
     End Sub
 

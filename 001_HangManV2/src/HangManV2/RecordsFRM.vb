@@ -127,6 +127,7 @@ Public Class RecordsFRM
 
         G.DrawString(Name, FNT, LB2, (Tmp.Width / 2) - (NameSize.Width / 2), Y)
         G.DrawString(Score, FNT, LB2, (Tmp.Width / 2) - (ScoreSize.Width / 2), Y2)
+        G.Dispose() : FNT.Dispose() : LB.Dispose() : LB2.Dispose()
 
         Alpha = Alpha + 1
 
@@ -141,10 +142,14 @@ Public Class RecordsFRM
         End If
 
         Dim Fx As New Effects
+        Dim Unframed As Bitmap = Tmp, Shown As Image = pb1.BackgroundImage
 
         Tmp = Fx.ApplyBorder(Tmp, 20, Color.Snow, Color.Gold, Effects.EdgeStyle.Round)
 
         pb1.BackgroundImage = Tmp
+        ' The entry before its border and the one shown by the last tick are no longer needed.
+        Unframed.Dispose()
+        If Shown IsNot Nothing Then Shown.Dispose()
 
     End Sub
 
