@@ -36,9 +36,9 @@ Public Class Form1
         Dim ad As New Dictionary.CDict
         ad.DictNum = My.Settings.Dictionary
         Randomize()
-        ' Randomize reseeds Rnd from the clock, and Rnd() * 100 rounds to a seed from 0 to 100. So
-        ' at most 101 different word sequences can occur.
-        Dim rn As New Random(Rnd() * 100)
+        ' Randomize reseeds Rnd from the clock, and Rnd() * Integer.MaxValue rounds to a seed from 0
+        ' up to Integer.MaxValue.
+        Dim rn As New Random(Rnd() * Integer.MaxValue)
         Dim s As String = ""
         ' Random.Next excludes its upper bound, so the + 1 makes MaxLen itself reachable. For
         ' example, MinLen 4 and MaxLen 6 give lengths 4, 5 or 6. If MinLen is more than MaxLen +
@@ -74,11 +74,14 @@ Public Class Form1
 
             g.DrawLine(p, x, y, x + 25, y)
         Next
+        g.Dispose() : p.Dispose()
         pb1.Image = b
         ' This restores all 26 letters and wipes the "**" marks.
         CreateLetters()
         Stats.Visible = False
         lstLetters.Enabled = True
+        ' The letters are new and none is chosen, so Select waits for a choice.
+        Button1.Enabled = False
         ' A blank bitmap clears the previous gallows.
         pb2.Image = New Bitmap(pb2.Width, pb2.Height)
         wrong_g = 0
@@ -113,6 +116,7 @@ Public Class Form1
         Dim b As New LinearGradientBrush(rect, Color.Transparent, c, LinearGradientMode.Horizontal)
         b.SetSigmaBellShape(0.85)
         g.FillRectangle(b, 0, 0, bb.Width, bb.Height)
+        g.Dispose() : b.Dispose()
         Stats.BackgroundImage = bb
 
         totalGuesses.Text = Correct_g + wrong_g
@@ -147,6 +151,7 @@ Public Class Form1
         g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
         g.TextRenderingHint = Drawing.Text.TextRenderingHint.ClearTypeGridFit
         g.DrawString(l, tb1.Font, bv, p)
+        g.Dispose() : bv.Dispose()
         pb1.Image = b
         ' Correct counts revealed positions, not guesses. A word with a letter twice adds 2 here
         ' for one pick.
@@ -425,6 +430,7 @@ L0:
                 EndGame()
         End Select
 
+        g.Dispose() : p.Dispose()
         pb2.Image = b
     End Sub
 
@@ -575,7 +581,10 @@ L0:
         ' On reversal Foc jumps to 0.9 or 0.1, keeping the next band inside the blend.
         If Foc >= 1 Then UP = False : Foc = 0.9
         If Foc <= 0 Then UP = True : Foc = 0.1
+        graph.Dispose() : lgb.Dispose()
+        Dim shown As Image = pb2.BackgroundImage
         pb2.BackgroundImage = bitmap
+        If shown IsNot Nothing Then shown.Dispose()
     End Sub
 End Class
 End Namespace
