@@ -61,6 +61,8 @@ Public Class FRMAbout
         g.DrawImage(rRv, R5.Location)
         g.DrawImage(rRvi, R6.Location)
         g.DrawImage(RRvii, R7.Location)
+        g.Dispose() : grLG.Dispose()
+        rRi.Dispose() : rRii.Dispose() : rRiii.Dispose() : rRiv.Dispose() : rRv.Dispose() : rRvi.Dispose() : RRvii.Dispose()
         Me.BackgroundImage = bmp
     End Sub
     ''' <summary>
@@ -81,6 +83,7 @@ Public Class FRMAbout
         Dim sbr As SolidBrush = New SolidBrush(Color.Black)
         sbr.Color = clr
         g.FillRectangle(sbr, New Rectangle(0, 0, bmp.Width, bmp.Height))
+        g.Dispose() : sbr.Dispose()
         Return bmp
     End Function
 

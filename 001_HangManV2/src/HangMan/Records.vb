@@ -58,6 +58,7 @@ Public Class Records
 
         g.DrawImage(b1, New Point(Button1.Location.X - 15, Button1.Location.Y - 15))
         g.DrawImage(b2, New Point(Button2.Location.X - 15, Button2.Location.Y - 15))
+        g.Dispose() : grad.Dispose() : g1.Dispose() : g2.Dispose() : b1.Dispose() : b2.Dispose()
         Button1.Visible = True
         Button2.Visible = True
         ' The background is assigned last, so the form shows the finished picture.
@@ -105,6 +106,7 @@ Public Class Records
 
         g.DrawImage(b1, New Point(Button1.Location.X - 15, Button1.Location.Y - 15))
         g.DrawImage(b2, New Point(Button2.Location.X - 15, Button2.Location.Y - 15))
+        g.Dispose() : g1.Dispose() : g2.Dispose() : b1.Dispose() : b2.Dispose()
         Button1.Visible = True
         Button2.Visible = True
 
@@ -156,6 +158,8 @@ Public Class Records
         Dim bmp As Object = IMGS.EditOpacity(bmp3, op)
         op += 5
         g.DrawImage(Reflection.CreateFade(bmp3, 25), New PointF(50, 50))
+        g.Dispose()
+        Me.Invalidate()
         LoadRecords()
     End Sub
 
@@ -199,9 +203,13 @@ Public Class Records
 
         g.DrawImage(b1, New Point(Button1.Location.X - 15, Button1.Location.Y - 15))
         g.DrawImage(b2, New Point(Button2.Location.X - 15, Button2.Location.Y - 15))
+        g.Dispose() : grad.Dispose() : g1.Dispose() : g2.Dispose() : b1.Dispose() : b2.Dispose()
         Button1.Visible = True
         Button2.Visible = True
+        ' The old background shows the old scores and is no longer needed.
+        Dim shown As Image = Me.BackgroundImage
         Me.BackgroundImage = bm
+        If shown IsNot Nothing Then shown.Dispose()
     End Sub
 End Class
 End Namespace

@@ -73,12 +73,18 @@ Public Class RecordsFRM
         ' increment at the end of the tick.
         lbl1.ForeColor = Color.FromArgb(Alpha, lbl1.ForeColor.R, lbl1.ForeColor.G, lbl1.ForeColor.B)
         lbl1.Text = print
-        Dim g As Graphics = Graphics.FromImage(bit)
-        Dim b As New SolidBrush(Color.DarkGoldenrod)
-        ' The hidden label only supplies the font and size used to centre the text.
-        g.DrawString(print, lbl1.Font, b, CSng((Me.Width / 2) - (lbl1.Width / 2)), CSng(((Me.Height / 2)) - (lbl1.Height / 2)))
+        ' Each tick writes on a fresh copy of the box, so the entry before leaves nothing behind.
+        Dim shown As New Bitmap(bit)
+        Dim g As Graphics = Graphics.FromImage(shown)
+        Dim b As New SolidBrush(Color.FromArgb(Alpha, Color.DarkGoldenrod))
+        ' The hidden label only supplies the font and size used to centre the text on the form.
+        ' The box is drawn at pb1's first location, 25 up and left of its current one, so that
+        ' offset is taken off.
+        g.DrawString(print, lbl1.Font, b, CSng((Me.Width / 2) - (lbl1.Width / 2) - (pb1.Location.X - 25)), CSng(((Me.Height / 2)) - (lbl1.Height / 2) - (pb1.Location.Y - 25)))
         Dim g1 As Graphics = Graphics.FromImage(Me.BackgroundImage)
-        g1.DrawImage(bit, New Point(pb1.Location.X - 25, pb1.Location.Y - 25))
+        g1.DrawImage(shown, New Point(pb1.Location.X - 25, pb1.Location.Y - 25))
+        g.Dispose() : g1.Dispose() : b.Dispose() : shown.Dispose()
+        Me.Invalidate()
         pb1.BackColor = Color.Transparent
         Alpha += 1
 
