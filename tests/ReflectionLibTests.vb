@@ -19,6 +19,14 @@ Public Class ReflectionLibTests
         Return picture
     End Function
 
+    Private Shared Function Red(ByVal width As Integer, ByVal height As Integer) As Bitmap
+        Dim picture As New Bitmap(width, height)
+        Using g = Graphics.FromImage(picture)
+            g.Clear(Color.Red)
+        End Using
+        Return picture
+    End Function
+
     <Test>
     Public Sub ApplyReflectionMirrorsTheBottomRowsBelowAGapWithFallingOpacity()
         Dim picture = Rows()
@@ -42,12 +50,7 @@ Public Class ReflectionLibTests
 
     <Test>
     Public Sub CreateFadeClearsTheEdgesAndKeepsTheCentre()
-        Dim picture As New Bitmap(40, 40)
-        Using g = Graphics.FromImage(picture)
-            g.Clear(Color.Red)
-        End Using
-
-        Dim faded = Reflection.CreateFade(picture, 10)
+        Dim faded = Reflection.CreateFade(Red(40, 40), 10)
 
         For Each edge In {New Point(0, 20), New Point(20, 0), New Point(39, 20), New Point(20, 39)}
             Assert.That(faded.GetPixel(edge.X, edge.Y).A, [Is].EqualTo(0), edge.ToString())
@@ -55,11 +58,7 @@ Public Class ReflectionLibTests
         Assert.That(faded.GetPixel(5, 20).A, [Is].InRange(100, 155))
         Assert.That(faded.GetPixel(20, 20).ToArgb(), [Is].EqualTo(Color.Red.ToArgb()))
 
-        Dim tall As New Bitmap(10, 30)
-        Using g = Graphics.FromImage(tall)
-            g.Clear(Color.Red)
-        End Using
-        Dim narrow = Reflection.CreateFade(tall, 20)
+        Dim narrow = Reflection.CreateFade(Red(10, 30), 20)
         Assert.That(narrow.GetPixel(0, 15).A, [Is].EqualTo(0), "a fade longer than half of both sides")
         Assert.That(narrow.GetPixel(9, 15).A, [Is].EqualTo(0), "a fade longer than half of both sides")
 
