@@ -117,6 +117,7 @@ Class Effects
         Dim Brush As SolidBrush = New SolidBrush(BorderColor)
         OutputGraphics.FillRectangle(Brush, New Rectangle(0, 0, OutputBitmap.Width, OutputBitmap.Height))
         OutputGraphics.DrawImage(Bitmap, BorderWidth, BorderWidth)
+        OutputGraphics.Dispose() : Brush.Dispose()
         Return OutputBitmap
 
     End Function
