@@ -243,11 +243,10 @@ L0:
         Dim b As New Bitmap(pb2.Width, pb2.Height)
         Dim g As Graphics = Graphics.FromImage(b)
         wrong_g += 1
-        Dim test As Object = wrong_g
         Dim c As Color = Color.Red
         Dim p As New Pen(c, 2)
         Dim x1, y1, x2, y2 As Integer
-        Select Case test
+        Select Case wrong_g
             Case 1
                 c = Color.Red
                 c = Color.FromArgb(100, c)

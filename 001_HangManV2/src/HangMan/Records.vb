@@ -118,12 +118,12 @@ Public Class Records
         If val = MsgBoxResult.Yes Then
             ' Reset returns every setting to its default. These three values are read first and
             ' written back so that only the records and game count are cleared.
-            Dim ml As Object = My.Settings.MaxLen, ml2 As Object = My.Settings.MinLen
-            Dim dic As Object = My.Settings.Dictionary
+            Dim ml As Integer = My.Settings.MaxLen, ml2 As Integer = My.Settings.MinLen
+            Dim dic As Integer = My.Settings.Dictionary
             My.Settings.Reset()
-            My.Settings.MaxLen = CInt(ml)
-            My.Settings.MinLen = CInt(ml2)
-            My.Settings.Dictionary = CInt(dic)
+            My.Settings.MaxLen = ml
+            My.Settings.MinLen = ml2
+            My.Settings.Dictionary = dic
             LoadRecords()
             ' The old background still shows the old scores, so the whole image is rebuilt.
             Start()
@@ -155,7 +155,7 @@ Public Class Records
     Public op As Integer = 1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim g As Graphics = Graphics.FromImage(Me.BackgroundImage)
-        Dim bmp As Object = IMGS.EditOpacity(bmp3, op)
+        IMGS.EditOpacity(bmp3, op)
         op += 5
         g.DrawImage(Reflection.CreateFade(bmp3, 25), New PointF(50, 50))
         g.Dispose()
