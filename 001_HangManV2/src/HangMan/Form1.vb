@@ -100,14 +100,14 @@ Public Class Form1
         ' This test matches the seventh miss from DrawHangMan. Any other call to EndGame means the
         ' word was completed.
         If wrong_g >= 7 Then
-            MsgBox("Sorry, But you lost this game of HangMan. After " & wrong_g & " tries, you couldn't guess that the correct word was:" & Chr(13) & UCase(Curword), MsgBoxStyle.Information, "You Lose!")
+            MsgBox("Sorry, But you lost this game of HangMan. After " & wrong_g & " tries, you couldn't guess that the correct word was:" & vbCr & UCase(Curword), MsgBoxStyle.Information, "You Lose!")
             My.Settings.GameCount += 1
             c = Color.Red
             d = Color.Firebrick
         Else
             c = Color.Green
             d = Color.LightGreen
-            MsgBox("Congradulations!, You won this game of hangman, after only " & wrong_g & " wrong guesses, and found the correct word to be:" & Chr(13) & UCase(Curword), MsgBoxStyle.Exclamation, "You win!!")
+            MsgBox("Congradulations!, You won this game of hangman, after only " & wrong_g & " wrong guesses, and found the correct word to be:" & vbCr & UCase(Curword), MsgBoxStyle.Exclamation, "You win!!")
             My.Settings.GameCount += 1
         End If
         Dim rect As New Rectangle(0, 0, bb.Width, bb.Height)

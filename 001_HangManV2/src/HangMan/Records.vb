@@ -113,7 +113,7 @@ Public Class Records
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim val As MsgBoxResult = MsgBox("Are you sure you want to delete ALL high score records?" & Chr(13) & _
+        Dim val As MsgBoxResult = MsgBox("Are you sure you want to delete ALL high score records?" & vbCr & _
                                          "This action CANNOT be undone!!!", MsgBoxStyle.YesNo, "Continue?")
         If val = MsgBoxResult.Yes Then
             ' Reset returns every setting to its default. These three values are read first and

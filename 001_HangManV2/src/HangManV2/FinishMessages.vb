@@ -33,7 +33,7 @@ Module FinishMessages
         End Select
         ' s was upper-cased only here: it is passed ByVal, so the caller's string keeps its case.
         ' The box is modal with an OK button only.
-        MsgBox(message, vbExclamation + 0, "YOU WIN!!!!")
+        MsgBox(message, vbExclamation + vbOKOnly, "YOU WIN!!!!")
     End Sub
 
     Sub lose(ByVal correct As Integer, ByVal bad As Integer, ByVal s As String)
@@ -61,7 +61,7 @@ Module FinishMessages
             Case 5
                 message = "What a game! Too bad you LOST! Better luck next time!"
         End Select
-        MsgBox(message, vbExclamation + 0, "YOU LOSE!")
+        MsgBox(message, vbExclamation + vbOKOnly, "YOU LOSE!")
     End Sub
 
 End Module
