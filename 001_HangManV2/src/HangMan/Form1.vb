@@ -159,16 +159,16 @@ Public Class Form1
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim yes As Integer = lstLetters.SelectedIndex
-        Dim l = lstLetters.Items(yes)
+        Dim index As Integer = lstLetters.SelectedIndex
+        Dim l = lstLetters.Items(index)
         ' Contains and InStr compare case-sensitively, so hits only register if Curword holds
         ' lower-case letters.
         Dim a = LCase(l)
         ' "**" marks a letter already used. Replacing the item in place keeps every other letter
         ' at its index.
         If a = "**" Then Return
-        lstLetters.Items.RemoveAt(yes)
-        lstLetters.Items.Insert(yes, "**")
+        lstLetters.Items.RemoveAt(index)
+        lstLetters.Items.Insert(index, "**")
         Button1.Enabled = False
         If Curword.Contains(a) = False Then
             DrawHangMan()

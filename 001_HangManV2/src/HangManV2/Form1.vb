@@ -401,12 +401,12 @@ Public Class Form1
         'draw a blank gradient brush over a pic bix so that resizing does not get wierd.
         g.FillRectangle(bgrad, New Rectangle(0, 0, Panel1.Width, Panel1.Height))
         ' add a border that is like an outdented window
-        Dim ParrotGreen As New Pen(Color.DarkGoldenrod, 1)
-        Dim ParrotGreenDarker As New Pen(Color.Goldenrod, 1)
-        Dim ParrotGreenDarkest As New Pen(Color.Gold, 1)
-        g.DrawRectangle(ParrotGreenDarkest, New Rectangle(0, 0, Panel1.Width - 1, Panel1.Height - 1))
-        g.DrawRectangle(ParrotGreenDarker, New Rectangle(1, 1, Panel1.Width - 3, Panel1.Height - 3))
-        g.DrawRectangle(ParrotGreen, New Rectangle(2, 2, Panel1.Width - 5, Panel1.Height - 5))
+        Dim DarkGoldenrodPen As New Pen(Color.DarkGoldenrod, 1)
+        Dim GoldenrodPen As New Pen(Color.Goldenrod, 1)
+        Dim GoldPen As New Pen(Color.Gold, 1)
+        g.DrawRectangle(GoldPen, New Rectangle(0, 0, Panel1.Width - 1, Panel1.Height - 1))
+        g.DrawRectangle(GoldenrodPen, New Rectangle(1, 1, Panel1.Width - 3, Panel1.Height - 3))
+        g.DrawRectangle(DarkGoldenrodPen, New Rectangle(2, 2, Panel1.Width - 5, Panel1.Height - 5))
         'draws the gradient backround for the panel
         Panel1.BackgroundImage = pic
 
