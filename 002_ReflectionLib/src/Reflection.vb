@@ -21,7 +21,7 @@ Public Module Reflection
         If EndOpacity > 360 Then EndOpacity = 360 Else If EndOpacity < 0 Then EndOpacity = 0
         ' With no reflection the same Bitmap object is returned, not a new one.
         If Depth = 0 Then Return Bmp
-        Dim i, b, x, y, bb As Object
+        Dim i, b, x, y As Object
         Dim de As Object
         ' Opacity step per reflected row, e.g. StartOpacity 255, EndOpacity 0, Depth 51 gives 5
         ' less per row.
@@ -46,18 +46,17 @@ Public Module Reflection
         Next x
         For b = 1 To Depth
             For i = 0 To Bmp.Width - 1
-                bb = i
                 ' Row b = 1 reads the bottom source row and writes it to row Height + Distance,
                 ' mirroring downward.
                 de = b + Bmp.Height + Distance - 1
-                clr = Bmp.GetPixel(bb, Bmp.Height - b)
+                clr = Bmp.GetPixel(i, Bmp.Height - b)
                 ' Opacity 255 keeps the source alpha and lower values subtract from it, e.g. alpha
                 ' 255 at opacity 200 gives 200; opacity above 255 raises partly transparent pixels
                 ' toward solid.
                 yAddition = clr.A - (255 - thispixelopacity)
                 If yAddition < 0 Then yAddition = 0
                 If yAddition > 255 Then yAddition = 255
-                Bmp2.SetPixel(bb, de, Drawing.Color.FromArgb(yAddition, clr.R, clr.G, clr.B))
+                Bmp2.SetPixel(i, de, Drawing.Color.FromArgb(yAddition, clr.R, clr.G, clr.B))
             Next i
             thispixelopacity -= difopacity
             ' When StartOpacity is below EndOpacity the step is negative and opacity rises; the
@@ -74,57 +73,54 @@ Public Module Reflection
     ''' <returns>Bitmap of an image with a fade</returns>
     Public Function CreateFade(ByVal bmp2 As Drawing.Bitmap, ByVal length As Decimal) As Drawing.Bitmap
         Dim i, b As Object
-        ' Both names refer to the passed bitmap, which is changed in place and returned.
-        Dim bmp As Bitmap = bmp2
-        Dim bmp3 As Bitmap = bmp2
-        If length > bmp.Height / 2 Then
-            length = bmp.Height / 2
+        If length > bmp2.Height / 2 Then
+            length = bmp2.Height / 2
         End If
-        If length > bmp.Width / 2 Then
-            length = bmp.Width / 2
+        If length > bmp2.Width / 2 Then
+            length = bmp2.Width / 2
         End If
         ' A fade of no length leaves the picture as it is.
-        If length = 0 Then Return bmp
+        If length = 0 Then Return bmp2
         ' Alpha step per column or row, e.g. length 51 gives 5.
         Dim opaq As Decimal = 255 / length
         Dim defaultopacity As Decimal = 0
         Dim clr As New Color
         For i = 0 To length
-            For b = 0 To bmp.Height - 1
-                clr = bmp.GetPixel(i, b)
+            For b = 0 To bmp2.Height - 1
+                clr = bmp2.GetPixel(i, b)
                 ' The b range narrows with i, so corners are split diagonally between the two
                 ' edges they touch.
-                If b >= i And b <= bmp.Height - i Then bmp.SetPixel(i, b, Drawing.Color.FromArgb(defaultopacity, clr))
+                If b >= i And b <= bmp2.Height - i Then bmp2.SetPixel(i, b, Drawing.Color.FromArgb(defaultopacity, clr))
             Next
             defaultopacity += opaq
         Next i
         defaultopacity = 0
         For b = 0 To length
-            For i = 0 To bmp.Width - 1
-                clr = bmp3.GetPixel(i, b)
-                If i >= b And i <= bmp.Width - b Then bmp.SetPixel(i, b, Drawing.Color.FromArgb(defaultopacity, clr.R, clr.G, clr.B))
+            For i = 0 To bmp2.Width - 1
+                clr = bmp2.GetPixel(i, b)
+                If i >= b And i <= bmp2.Width - b Then bmp2.SetPixel(i, b, Drawing.Color.FromArgb(defaultopacity, clr.R, clr.G, clr.B))
             Next
             defaultopacity += opaq
         Next
         defaultopacity = 255
-        For i = bmp.Width - length - 1 To bmp.Width - 1
-            For b = 0 To bmp.Height - 1
-                clr = bmp3.GetPixel(i, b)
-                If b >= bmp.Width - i And b <= bmp.Height - (bmp.Width - i) Then bmp.SetPixel(i, b, Drawing.Color.FromArgb(defaultopacity, clr))
+        For i = bmp2.Width - length - 1 To bmp2.Width - 1
+            For b = 0 To bmp2.Height - 1
+                clr = bmp2.GetPixel(i, b)
+                If b >= bmp2.Width - i And b <= bmp2.Height - (bmp2.Width - i) Then bmp2.SetPixel(i, b, Drawing.Color.FromArgb(defaultopacity, clr))
             Next
             defaultopacity -= opaq
         Next
         defaultopacity = 255
-        For b = bmp.Height - length - 1 To bmp.Height - 1
-            For i = 0 To bmp.Width - 1
-                If i >= bmp.Height - b And i <= bmp.Width - (bmp.Height - b) Then
-                    clr = bmp3.GetPixel(i, b)
-                    bmp.SetPixel(i, b, Drawing.Color.FromArgb(defaultopacity, clr))
+        For b = bmp2.Height - length - 1 To bmp2.Height - 1
+            For i = 0 To bmp2.Width - 1
+                If i >= bmp2.Height - b And i <= bmp2.Width - (bmp2.Height - b) Then
+                    clr = bmp2.GetPixel(i, b)
+                    bmp2.SetPixel(i, b, Drawing.Color.FromArgb(defaultopacity, clr))
                 End If
             Next
             defaultopacity -= opaq
         Next
-        Return bmp
+        Return bmp2
     End Function
 
 
